@@ -52,6 +52,7 @@ Partial Class Form1
         Me.Label10 = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Button20 = New System.Windows.Forms.Button()
+        Me.Button30 = New System.Windows.Forms.Button()
         Me.Button17 = New System.Windows.Forms.Button()
         Me.Button18 = New System.Windows.Forms.Button()
         Me.Button19 = New System.Windows.Forms.Button()
@@ -273,6 +274,7 @@ Partial Class Form1
         Me.GroupBox1.Controls.Add(Me.Label10)
         Me.GroupBox1.Controls.Add(Me.Label9)
         Me.GroupBox1.Controls.Add(Me.Button20)
+        Me.GroupBox1.Controls.Add(Me.Button30)
         Me.GroupBox1.Controls.Add(Me.Button17)
         Me.GroupBox1.Controls.Add(Me.Button18)
         Me.GroupBox1.Controls.Add(Me.Button19)
@@ -387,6 +389,15 @@ Partial Class Form1
         Me.Button20.TabIndex = 37
         Me.Button20.Text = "Add Layer"
         Me.Button20.UseVisualStyleBackColor = True
+        '
+        'Button30
+        '
+        Me.Button30.Location = New System.Drawing.Point(270, 146)
+        Me.Button30.Name = "Button30"
+        Me.Button30.Size = New System.Drawing.Size(70, 39)
+        Me.Button30.TabIndex = 49
+        Me.Button30.Text = "Add Reverse Layer"
+        Me.Button30.UseVisualStyleBackColor = True
         '
         'Button17
         '
@@ -762,6 +773,7 @@ Partial Class Form1
     Friend WithEvents Label10 As Label
     Friend WithEvents Label9 As Label
     Friend WithEvents Button20 As Button
+    Friend WithEvents Button30 As Button
     Friend WithEvents Button17 As Button
     Friend WithEvents Button18 As Button
     Friend WithEvents Button19 As Button

@@ -106,8 +106,9 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click, Button3.Click
         'Download file
+        Dim bits As ListBox = If(sender Is Button3, ListBox2, ListBox1)
         Dim Temppath As String = System.IO.Path.GetTempPath & "OUTPUT" & Date.Now.Millisecond & ".csv"
         ' Creating and closing the file first leaves it empty even if a file from the same
         ' millisecond already exists, so Append starts at the beginning.
@@ -116,10 +117,10 @@ Public Class Form1
         ' between.
         FileOpen(1, Temppath, OpenMode.Append)
         Dim addsome = 0
-        While addsome < ListBox1.Items.Count - 1
+        While addsome < bits.Items.Count
             ' WriteLine puts each value in double quotes on its own line, so every bit appears as
             ' "1" or "0".
-            WriteLine(1, ListBox1.Items.Item(addsome))
+            WriteLine(1, bits.Items.Item(addsome))
             addsome += 1
         End While
         FileClose(1)
@@ -435,7 +436,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button30_Click(sender As Object, e As EventArgs)
+    Private Sub Button30_Click(sender As Object, e As EventArgs) Handles Button30.Click
         'Add layer
         'THIS IS THE MAIN CONVERTER
         Dim inputimage As New Bitmap(inputfile)

@@ -1,0 +1,62 @@
+Imports System.Reflection
+
+''' <summary>Left half of the window: upload, threshold preview and the two CSV downloads.</summary>
+Public Class MonochromeTests
+    Private form As Form1
+
+    <SetUp>
+    Sub OpenForm()
+        form = New Form1()
+    End Sub
+
+    <TearDown>
+    Sub CloseForm()
+        form.Dispose()
+    End Sub
+
+    ''' <summary>Uploads and processes a picture that is red on the left half and grey on the right.</summary>
+    Private Sub UploadAndProcessRedAndGrey()
+        Upload(form, form.Button4, MakeBitmap(Function(x, y) If(x < 64, Color.FromArgb(200, 0, 0), Color.FromArgb(100, 100, 100))))
+        Click(form.Button1)
+    End Sub
+
+    <Test>
+    Sub UploadKeepsTheChosenFileAsInput()
+        Dim path = MakeBitmap(Function(x, y) Color.Red)
+        Upload(form, form.Button4, path)
+        Assert.That(GetType(Form1).GetField("inputfile", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form), [Is].EqualTo(path))
+    End Sub
+
+    <Test>
+    Sub ProcessShowsInputAndThresholdedPreviewAndListsTheBits()
+        UploadAndProcessRedAndGrey()
+        Assert.That(form.PictureBox1.Image.Size, [Is].EqualTo(New Size(128, 64)))
+        Assert.That(Pixel(form.PictureBox2, 10, 10), [Is].EqualTo(Color.White.ToArgb))
+        Assert.That(Pixel(form.PictureBox2, 100, 10), [Is].EqualTo(Color.Black.ToArgb))
+        Assert.That(form.ListBox1.Items.Count, [Is].EqualTo(7938))
+        Assert.That(form.ListBox2.Items.Count, [Is].EqualTo(7938))
+        Assert.That({form.ListBox1.Items(0), form.ListBox1.Items(125), form.ListBox2.Items(0), form.ListBox2.Items(125)}, [Is].EqualTo({"1", "0", "0", "1"}))
+    End Sub
+
+    <Test>
+    Sub PixelIsWhiteWhenAnyChannelIsAboveItsSliderAndBlackOnlyWhenAllAreAtOrBelow()
+        Dim columns = {Color.FromArgb(151, 0, 0), Color.FromArgb(0, 151, 0), Color.FromArgb(0, 0, 151), Color.FromArgb(150, 150, 150)}
+        Upload(form, form.Button4, MakeBitmap(Function(x, y) If(x >= 1 AndAlso x <= 4, columns(x - 1), Color.Black)))
+        Click(form.Button1)
+        Assert.That(Enumerable.Range(0, 4).Select(Function(i) form.ListBox1.Items(i)), [Is].EqualTo({"1", "1", "1", "0"}))
+    End Sub
+
+    <Test>
+    Sub DownloadCsvWritesEveryBitOfTheResponse()
+        UploadAndProcessRedAndGrey()
+        Dim csv = WrittenFile("OUTPUT", Sub() ClickAndAccept(form.Button2))
+        Assert.That(File.ReadAllLines(csv), [Is].EqualTo(form.ListBox1.Items.Cast(Of String).Select(Function(bit) """" & bit & """")))
+    End Sub
+
+    <Test>
+    Sub DownloadInvertedCsvWritesEveryInvertedBit()
+        UploadAndProcessRedAndGrey()
+        Dim csv = WrittenFile("OUTPUT", Sub() ClickAndAccept(form.Button3))
+        Assert.That(File.ReadAllLines(csv), [Is].EqualTo(form.ListBox2.Items.Cast(Of String).Select(Function(bit) """" & bit & """")))
+    End Sub
+End Class

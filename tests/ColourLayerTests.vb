@@ -1,17 +1,7 @@
 ''' <summary>Right half of the window: colour layers, their preview, the digit text and the downloads.</summary>
 Public Class ColourLayerTests
-    Private form As Form1
+    Inherits FormTest
     Private ReadOnly Transparent As Integer = Color.FromArgb(0, 0, 0, 0).ToArgb
-
-    <SetUp>
-    Sub OpenForm()
-        form = New Form1()
-    End Sub
-
-    <TearDown>
-    Sub CloseForm()
-        form.Dispose()
-    End Sub
 
     ''' <summary>Uploads an input that is 250 bright in columns 0–31, 200 in 32–63 and black on the right half.</summary>
     Private Sub UploadBrightLeftDarkRight()

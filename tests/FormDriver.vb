@@ -1,5 +1,20 @@
 Imports System.Reflection
 
+''' <summary>Gives each test a new Form1, created as the program creates it and left unshown.</summary>
+Public MustInherit Class FormTest
+    Protected form As Form1
+
+    <SetUp>
+    Sub OpenForm()
+        form = New Form1()
+    End Sub
+
+    <TearDown>
+    Sub CloseForm()
+        form.Dispose()
+    End Sub
+End Class
+
 ''' <summary>Drives the unshown Form1 as a user does: clicks, file dialogs, message boxes and the files it writes.</summary>
 Module FormDriver
     ''' <summary>Raises the click through the button's protected OnClick, so the form's Handles wiring runs.</summary>

@@ -2,17 +2,7 @@ Imports System.Reflection
 
 ''' <summary>Left half of the window: upload, threshold preview and the two CSV downloads.</summary>
 Public Class MonochromeTests
-    Private form As Form1
-
-    <SetUp>
-    Sub OpenForm()
-        form = New Form1()
-    End Sub
-
-    <TearDown>
-    Sub CloseForm()
-        form.Dispose()
-    End Sub
+    Inherits FormTest
 
     ''' <summary>Uploads and processes a picture that is red on the left half and grey on the right.</summary>
     Private Sub UploadAndProcessRedAndGrey()
@@ -46,17 +36,19 @@ Public Class MonochromeTests
         Assert.That(Enumerable.Range(0, 4).Select(Function(i) form.ListBox1.Items(i)), [Is].EqualTo({"1", "1", "1", "0"}))
     End Sub
 
+    Private Sub AssertDownloadWritesEveryBit(button As Button, bits As ListBox)
+        UploadAndProcessRedAndGrey()
+        Dim csv = WrittenFile("OUTPUT", Sub() ClickAndAccept(button))
+        Assert.That(File.ReadAllLines(csv), [Is].EqualTo(bits.Items.Cast(Of String).Select(Function(bit) """" & bit & """")))
+    End Sub
+
     <Test>
     Sub DownloadCsvWritesEveryBitOfTheResponse()
-        UploadAndProcessRedAndGrey()
-        Dim csv = WrittenFile("OUTPUT", Sub() ClickAndAccept(form.Button2))
-        Assert.That(File.ReadAllLines(csv), [Is].EqualTo(form.ListBox1.Items.Cast(Of String).Select(Function(bit) """" & bit & """")))
+        AssertDownloadWritesEveryBit(form.Button2, form.ListBox1)
     End Sub
 
     <Test>
     Sub DownloadInvertedCsvWritesEveryInvertedBit()
-        UploadAndProcessRedAndGrey()
-        Dim csv = WrittenFile("OUTPUT", Sub() ClickAndAccept(form.Button3))
-        Assert.That(File.ReadAllLines(csv), [Is].EqualTo(form.ListBox2.Items.Cast(Of String).Select(Function(bit) """" & bit & """")))
+        AssertDownloadWritesEveryBit(form.Button3, form.ListBox2)
     End Sub
 End Class

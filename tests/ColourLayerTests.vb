@@ -83,13 +83,8 @@ Public Class ColourLayerTests
     <Test>
     Sub MagicWritesTheDigitOfEachLayerColourARowALine()
         UploadBrightLeftDarkRight()
-        Click(form.Button6)
-        Click(form.Button20)
         Click(form.Button5)
         form.CheckBox2.Checked = True
-        form.redslider.Value = 255
-        form.greenslider.Value = 255
-        form.blueslider.Value = 255
         Click(form.Button20)
         Click(form.Button21)
         Dim rows = form.RichTextBox1.Text.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)

@@ -11,8 +11,13 @@ Public Class Form1
         If CheckBox1.Checked = False Then
             'Old image capture script version 1.0
 
+            If inputfile = "" Then
+                MsgBox("Upload a bitmap first")
+                Exit Sub
+            End If
             Dim colnewbmp As New Bitmap(200, 200)
             Dim colinputimage As New Bitmap(inputfile)
+            If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
             PictureBox1.Image = colinputimage
             Dim col = 1
             Dim row = 1
@@ -56,6 +61,7 @@ Public Class Form1
             ' The preview shown is the copy reloaded from disk, so disposing the bitmap here does
             ' not blank PictureBox2.
             colnewbmp.Dispose()
+            If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
             PictureBox2.Image = Treeimage
 
         ElseIf CheckBox1.Checked = True Then
@@ -65,9 +71,10 @@ Public Class Form1
 
 
             Dim colnewbmp As New Bitmap(200, 200)
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             Dim colpasstoinputfile = OpenFileDialog1.FileName
             Dim colinputimage As New Bitmap(colpasstoinputfile)
+            If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
             PictureBox1.Image = colinputimage
             Dim col = 1
             Dim row = 1
@@ -86,7 +93,6 @@ Public Class Form1
                         colnewbmp.SetPixel(col, row, Color.White)
                         ListBox1.Items.Add("1")
                         ListBox2.Items.Add("0")
-                        MsgBox(colorred & colorgreen & colorblue)
                     Else
                         ListBox1.Items.Add("0")
                         ListBox2.Items.Add("1")
@@ -101,6 +107,7 @@ Public Class Form1
             colnewbmp.Save(Temppath)
             Dim Treeimage = Image.FromFile(Temppath)
             colnewbmp.Dispose()
+            If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
             PictureBox2.Image = Treeimage
         End If
 
@@ -132,7 +139,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' Only the path is stored here. The file is read when the preview or Add Layer runs.
         inputfile = OpenFileDialog1.FileName
     End Sub
@@ -284,6 +291,10 @@ Public Class Form1
     Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
         'Add layer
         'THIS IS THE MAIN CONVERTER
+        If inputfile = "" Then
+            MsgBox("Upload a bitmap first")
+            Exit Sub
+        End If
         Dim inputimage As New Bitmap(inputfile)
         Dim col = 1
         Dim row = 1
@@ -310,6 +321,7 @@ Public Class Form1
                 col += 1
             End If
         End While
+        inputimage.Dispose()
 
         ' colpreviewbmp is shared by all layers, so each Add Layer paints over the earlier ones
         ' instead of starting fresh. Unpainted pixels stay transparent and the chosen PictureBox
@@ -337,7 +349,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button28_Click(sender As Object, e As EventArgs) Handles Button28.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         inputfile = OpenFileDialog1.FileName
         ' Only the preview is replaced and colpreviewbmp keeps its layers. The next Add Layer
         ' shows colpreviewbmp again, thresholded from this file, which is now held in inputfile.
@@ -348,6 +360,10 @@ Public Class Form1
 
     Private Sub Button21_Click(sender As Object, e As EventArgs) Handles Button21.Click
         'attempt #2
+        If PictureBox3.Image Is Nothing Then
+            MsgBox("Add a layer or upload a bitmap first")
+            Exit Sub
+        End If
 
         'CLEAR TEXT BOX
         RichTextBox1.Text = ""
@@ -404,6 +420,10 @@ Public Class Form1
 
     Private Sub Button27_Click_1(sender As Object, e As EventArgs) Handles Button27.Click
         'DOWNLOAD COLOURLAYER AS BMP
+        If PictureBox3.Image Is Nothing Then
+            MsgBox("Add a layer or upload a bitmap first")
+            Exit Sub
+        End If
         Dim dlcoltemppath As String = System.IO.Path.GetTempPath & "LAYERCOLBMP" & Date.Now.Millisecond & ".bmp"
         PictureBox3.Image.Save(dlcoltemppath)
     End Sub
@@ -439,6 +459,10 @@ Public Class Form1
     Private Sub Button30_Click(sender As Object, e As EventArgs) Handles Button30.Click
         'Add layer
         'THIS IS THE MAIN CONVERTER
+        If inputfile = "" Then
+            MsgBox("Upload a bitmap first")
+            Exit Sub
+        End If
         Dim inputimage As New Bitmap(inputfile)
         Dim col = 1
         Dim row = 1
@@ -465,6 +489,7 @@ Public Class Form1
                 col += 1
             End If
         End While
+        inputimage.Dispose()
 
         PictureBox3.Image = colpreviewbmp
     End Sub

@@ -20,6 +20,7 @@ Public Class ColourLayerTests
 
     <Test>
     Sub AddLayerPaintsAboveTheSlidersAndLayersAddUp()
+        Assert.That(ClickAndAccept(form.Button20), [Is].EqualTo(1), "before an upload, a message asks for a bitmap")
         UploadBrightLeftDarkRight()
         Click(form.Button6)
         Click(form.Button20)
@@ -43,6 +44,7 @@ Public Class ColourLayerTests
 
     <Test>
     Sub AddReverseLayerPaintsBelowTheSliders()
+        Assert.That(ClickAndAccept(form.Button30), [Is].EqualTo(1), "before an upload, a message asks for a bitmap")
         UploadBrightLeftDarkRight()
         Click(form.Button8)
         Click(form.Button30)
@@ -56,12 +58,15 @@ Public Class ColourLayerTests
         Click(form.Button20)
         Click(form.Button26)
         Assert.That(form.PictureBox3.Image, [Is].Null)
+        Assert.That({ClickAndAccept(form.Button21), ClickAndAccept(form.Button27)}, [Is].EqualTo({1, 1}), "Magic and Download Bitmap Preview ask for a layer")
         Click(form.Button30)
         Assert.That(Pixel(form.PictureBox3, 10, 10), [Is].EqualTo(Transparent))
     End Sub
 
     <Test>
     Sub DirectBitmapUploadShowsTheBitmapAndTakesItAsInput()
+        ClickAndAccept(form.Button28, cancel:=True)
+        Assert.That(form.PictureBox3.Image, [Is].Null)
         Upload(form, form.Button28, MakeBitmap(Function(x, y) If(x < 64, Color.White, Color.Black)))
         Assert.That(Pixel(form.PictureBox3, 100, 10), [Is].EqualTo(Color.Black.ToArgb))
         Click(form.Button9)

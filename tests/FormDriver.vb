@@ -22,18 +22,25 @@ Module FormDriver
         GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(button, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Clicks, then presses OK or Open on the modal dialog or message box that the click opens.</summary>
-    Sub ClickAndAccept(button As Button)
+    ''' <summary>Clicks, then presses OK or Open (Cancel if cancel is set) on each modal dialog or message box that the click opens, and returns how many opened.</summary>
+    Function ClickAndAccept(button As Button, Optional cancel As Boolean = False) As Integer
+        Dim answered As New HashSet(Of Form)
         Dim accepter As New Timer With {.Interval = 100}
         AddHandler accepter.Tick,
             Sub()
                 Dim dialog = Application.OpenForms.OfType(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso f.AcceptButton IsNot Nothing)
-                If dialog IsNot Nothing Then dialog.AcceptButton.PerformClick()
+                If dialog Is Nothing Then Return
+                answered.Add(dialog)
+                Call If(cancel, dialog.CancelButton, dialog.AcceptButton).PerformClick()
             End Sub
         accepter.Start()
-        Click(button)
-        accepter.Stop()
-    End Sub
+        Try
+            Click(button)
+        Finally
+            accepter.Stop()
+        End Try
+        Return answered.Count
+    End Function
 
     ''' <summary>Types the path into the file dialog that the button opens and presses Open.</summary>
     Sub Upload(form As Form1, button As Button, path As String)

@@ -11,14 +11,18 @@ Public Class MonochromeTests
     End Sub
 
     <Test>
-    Sub UploadKeepsTheChosenFileAsInput()
+    Sub UploadKeepsTheChosenFileAsInputAndACancelledUploadNone()
+        Dim input = GetType(Form1).GetField("inputfile", BindingFlags.Instance Or BindingFlags.NonPublic)
+        ClickAndAccept(form.Button4, cancel:=True)
+        Assert.That(input.GetValue(form), [Is].Null)
         Dim path = MakeBitmap(Function(x, y) Color.Red)
         Upload(form, form.Button4, path)
-        Assert.That(GetType(Form1).GetField("inputfile", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form), [Is].EqualTo(path))
+        Assert.That(input.GetValue(form), [Is].EqualTo(path))
     End Sub
 
     <Test>
     Sub ProcessShowsInputAndThresholdedPreviewAndListsTheBits()
+        Assert.That(ClickAndAccept(form.Button1), [Is].EqualTo(1), "before an upload, a message asks for a bitmap")
         UploadAndProcessRedAndGrey()
         Assert.That(form.PictureBox1.Image.Size, [Is].EqualTo(New Size(128, 64)))
         Assert.That(Pixel(form.PictureBox2, 10, 10), [Is].EqualTo(Color.White.ToArgb))
@@ -34,6 +38,16 @@ Public Class MonochromeTests
         Upload(form, form.Button4, MakeBitmap(Function(x, y) If(x >= 1 AndAlso x <= 4, columns(x - 1), Color.Black)))
         Click(form.Button1)
         Assert.That(Enumerable.Range(0, 4).Select(Function(i) form.ListBox1.Items(i)), [Is].EqualTo({"1", "1", "1", "0"}))
+    End Sub
+
+    <Test>
+    Sub AbandonedVersionTwoProcessesTheFileItAsksForWithNoMessageAPixel()
+        form.CheckBox1.Checked = True
+        ClickAndAccept(form.Button1, cancel:=True)
+        Assert.That(form.ListBox1.Items, [Is].Empty)
+        form.OpenFileDialog1.FileName = MakeBitmap(Function(x, y) If(x = 1 AndAlso y = 1, Color.White, Color.Black))
+        Assert.That(ClickAndAccept(form.Button1), [Is].EqualTo(1), "only the file dialog opens")
+        Assert.That(form.ListBox1.Items(0), [Is].EqualTo("1"))
     End Sub
 
     Private Sub AssertDownloadWritesEveryBit(button As Button, bits As ListBox)

@@ -11,8 +11,7 @@ Public Class StartTests
                 opened.Close()
             End Sub
         closer.Start()
-        Dim main = GetType(Form1).Assembly.EntryPoint
-        main.Invoke(Nothing, If(main.GetParameters.Length = 0, Nothing, {New String() {}}))
+        GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, Nothing)
         Assert.That(opened, [Is].Not.Null)
     End Sub
 End Class

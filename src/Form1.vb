@@ -57,12 +57,12 @@ Public Class Form1
             ' same path.
             Dim Temppath As String = System.IO.Path.GetTempPath & "preview" & Date.Now.Millisecond & ".bmp"
             colnewbmp.Save(Temppath)
-            Dim Treeimage = Image.FromFile(Temppath)
+            Dim previewimage = Image.FromFile(Temppath)
             ' The preview shown is the copy reloaded from disk, so disposing the bitmap here does
             ' not blank PictureBox2.
             colnewbmp.Dispose()
             If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
-            PictureBox2.Image = Treeimage
+            PictureBox2.Image = previewimage
 
         ElseIf CheckBox1.Checked = True Then
 
@@ -105,10 +105,10 @@ Public Class Form1
 
             Dim Temppath As String = System.IO.Path.GetTempPath & "preview" & Date.Now.Millisecond & ".bmp"
             colnewbmp.Save(Temppath)
-            Dim Treeimage = Image.FromFile(Temppath)
+            Dim previewimage = Image.FromFile(Temppath)
             colnewbmp.Dispose()
             If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
-            PictureBox2.Image = Treeimage
+            PictureBox2.Image = previewimage
         End If
 
     End Sub
@@ -123,12 +123,12 @@ Public Class Form1
         ' File number 1 stays open until FileClose, and no other code may use that number in
         ' between.
         FileOpen(1, Temppath, OpenMode.Append)
-        Dim addsome = 0
-        While addsome < bits.Items.Count
+        Dim bitindex = 0
+        While bitindex < bits.Items.Count
             ' WriteLine puts each value in double quotes on its own line, so every bit appears as
             ' "1" or "0".
-            WriteLine(1, bits.Items.Item(addsome))
-            addsome += 1
+            WriteLine(1, bits.Items.Item(bitindex))
+            bitindex += 1
         End While
         FileClose(1)
         MsgBox("File saved to" & Temppath)
@@ -389,11 +389,11 @@ Public Class Form1
                 col = 1
             Else
                 'pixel analysis
-                Dim colourmethod As Color = cpinputimage.GetPixel(col, row)
+                Dim pixel As Color = cpinputimage.GetPixel(col, row)
                 ' ToArgb compares all four channels, so a pixel gives a digit only if it exactly
                 ' matches one of the fifteen layer colours. Anything else adds nothing, including
                 ' transparent pixels no layer painted, and that line gets shorter.
-                Dim pixelcolour As Integer = colourmethod.ToArgb
+                Dim pixelcolour As Integer = pixel.ToArgb
 
                 ' Each colour here must stay the same one the matching layer button sets in
                 ' previewcolour, or that layer exports as nothing or as the wrong digit.
@@ -430,12 +430,12 @@ Public Class Form1
 
     Private Sub Button29_Click(sender As Object, e As EventArgs) Handles Button29.Click
         'DOWNLOAD
-        Dim dDtemppath As String = System.IO.Path.GetTempPath & "CCPRAWR" & Date.Now.Millisecond
+        Dim dltexttemppath As String = System.IO.Path.GetTempPath & "CCPRAWR" & Date.Now.Millisecond
         ' File.Create makes sure the file exists and is closed before WriteAllText replaces its
         ' contents. The name has no extension.
-        File.Create(dDtemppath).Dispose()
-        My.Computer.FileSystem.WriteAllText(dDtemppath, RichTextBox1.Text, False)
-        MsgBox("Output saved to: " & dDtemppath)
+        File.Create(dltexttemppath).Dispose()
+        My.Computer.FileSystem.WriteAllText(dltexttemppath, RichTextBox1.Text, False)
+        MsgBox("Output saved to: " & dltexttemppath)
 
 
     End Sub

@@ -72,8 +72,7 @@ Public Class Form1
 
             Dim colnewbmp As New Bitmap(200, 200)
             If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-            Dim colpasstoinputfile = OpenFileDialog1.FileName
-            Dim colinputimage As New Bitmap(colpasstoinputfile)
+            Dim colinputimage As New Bitmap(OpenFileDialog1.FileName)
             If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
             PictureBox1.Image = colinputimage
             Dim col = 1
@@ -332,10 +331,9 @@ Public Class Form1
 
     Private Sub Button26_Click(sender As Object, e As EventArgs) Handles Button26.Click
         'WILL RESET OUTPUT TO NULL
-        Dim colclearbmp As New Bitmap(200, 200)
         ' The new bitmap starts fully transparent, so the next layer is painted on an empty
         ' canvas.
-        colpreviewbmp = colclearbmp
+        colpreviewbmp = New Bitmap(200, 200)
         PictureBox3.Image = Nothing
 
     End Sub

@@ -31,14 +31,13 @@ Public Class Form1
                     col = 1
                 Else
                     'pixel analysis
-                    Dim colorred As String = colinputimage.GetPixel(col, row).R.ToString
-                    Dim colorgreen As String = colinputimage.GetPixel(col, row).G.ToString
-                    Dim colorblue As String = colinputimage.GetPixel(col, row).B.ToString
+                    Dim colorred As Integer = colinputimage.GetPixel(col, row).R
+                    Dim colorgreen As Integer = colinputimage.GetPixel(col, row).G
+                    Dim colorblue As Integer = colinputimage.GetPixel(col, row).B
 
-                    ' VB turns the string back into a number to compare it with the slider. A
-                    ' pixel turns white if any one channel exceeds its slider, and black only when
-                    ' all three are at or below. With all sliders at 150, (200, 10, 10) is white
-                    ' and (150, 150, 150) is black.
+                    ' A pixel turns white if any one channel exceeds its slider, and black only
+                    ' when all three are at or below. With all sliders at 150, (200, 10, 10) is
+                    ' white and (150, 150, 150) is black.
                     If colorred > redslider.Value Or colorgreen > greenslider.Value Or colorblue > blueslider.Value Then
                         colnewbmp.SetPixel(col, row, Color.White)
                         ListBox1.Items.Add("1")
@@ -84,9 +83,9 @@ Public Class Form1
                     col = 1
                 Else
                     'pixel analysis
-                    Dim colorred As String = colinputimage.GetPixel(col, row).R
-                    Dim colorgreen As String = colinputimage.GetPixel(col, row).G
-                    Dim colorblue As String = colinputimage.GetPixel(col, row).B
+                    Dim colorred As Integer = colinputimage.GetPixel(col, row).R
+                    Dim colorgreen As Integer = colinputimage.GetPixel(col, row).G
+                    Dim colorblue As Integer = colinputimage.GetPixel(col, row).B
 
                     If colorred > redslider.Value Or colorgreen > greenslider.Value Or colorblue > blueslider.Value Then
                         colnewbmp.SetPixel(col, row, Color.White)
@@ -303,9 +302,9 @@ Public Class Form1
                 col = 1
             Else
                 'pixel analysis
-                Dim colorred As String = inputimage.GetPixel(col, row).R.ToString
-                Dim colorgreen As String = inputimage.GetPixel(col, row).G.ToString
-                Dim colorblue As String = inputimage.GetPixel(col, row).B.ToString
+                Dim colorred As Integer = inputimage.GetPixel(col, row).R
+                Dim colorgreen As Integer = inputimage.GetPixel(col, row).G
+                Dim colorblue As Integer = inputimage.GetPixel(col, row).B
 
                 ' Without flood bg, only pixels above threshold take the layer colour. With it,
                 ' every scanned pixel does, so a later flooded layer covers all earlier ones.
@@ -470,9 +469,9 @@ Public Class Form1
                 col = 1
             Else
                 'pixel analysis
-                Dim colorred As String = inputimage.GetPixel(col, row).R.ToString
-                Dim colorgreen As String = inputimage.GetPixel(col, row).G.ToString
-                Dim colorblue As String = inputimage.GetPixel(col, row).B.ToString
+                Dim colorred As Integer = inputimage.GetPixel(col, row).R
+                Dim colorgreen As Integer = inputimage.GetPixel(col, row).G
+                Dim colorblue As Integer = inputimage.GetPixel(col, row).B
 
                 ' This is the reverse of the Add Layer test: a pixel is painted when any channel
                 ' is below its slider.
